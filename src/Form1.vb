@@ -132,7 +132,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
-        Process.Start("https://drive.google.com/file/d/example-file-28/view")
+        Process.Start("https://drive.google.com/file/d/example-file-29/view")
     End Sub
 
     Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
@@ -140,7 +140,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
-        Process.Start("https://drive.google.com/file/d/example-file-30/view")
+        Process.Start("https://drive.google.com/file/d/example-file-31/view")
     End Sub
 
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
