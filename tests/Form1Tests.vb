@@ -26,9 +26,8 @@ Public Class Form1Tests
     ''' <summary>Each button of the group box opens one drive address, and no two the same.</summary>
     Private Shared Sub AssertEachOpensItsOwnDriveAddress(groupName As String, count As Integer)
         Using form As Form1 = ShownForm()
-            Dim buttons = form.Controls(groupName).Controls.OfType(Of Button)().ToList()
             Dim addresses As New List(Of String)
-            For Each button In buttons
+            For Each button In form.Controls(groupName).Controls.OfType(Of Button)()
                 Dim urls = Opened(button)
                 Assert.Equal(1, urls.Length)
                 Assert.StartsWith("https://drive.google.com/file/d/example-file-", urls(0))
